@@ -5,10 +5,14 @@ Partial Public Class Form1
 #Region "Reduce App Loader Size"
 
 
-    Private Sub BrowseDirWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BrowseDirWorker1.DoWork
+    Private Sub BrowseDirWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BrowseDirWorker1.DoWork, ShrinkDirWorker1.DoWork
         'Here we'll make the folder, if it doesn't exist, that the removed files will be moved to.
         Dim myfolder As String
-        myfolder = FolderBrowserDialog1.SelectedPath.ToString
+        If sender Is ShrinkDirWorker1 Then
+            myfolder = My.Computer.FileSystem.CurrentDirectory
+        Else
+            myfolder = FolderBrowserDialog1.SelectedPath.ToString
+        End If
 
         If My.Computer.FileSystem.DirectoryExists(myfolder & "\Java\RemovedFiles\") Then
         Else
@@ -61,7 +65,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(myfolder & "\Java\RemovedFiles\net_rim_bb_options_app.cod")
                 End If
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                 Else
                     System.IO.File.Move(myfolder & "\Java\net_rim_bb_options_app.cod", myfolder & "\Java\RemovedFiles\net_rim_bb_options_app.cod")
                     System.IO.File.Delete(myfolder & "\Java\net_rim_bb_options_app.cod")
@@ -76,7 +80,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(myfolder & "\Java\RemovedFiles\net_rim_cldc_io_impl.cod")
                 End If
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                 Else
                     System.IO.File.Move(myfolder & "\Java\net_rim_cldc_io_impl.cod", myfolder & "\Java\RemovedFiles\net_rim_cldc_io_impl.cod")
                     System.IO.File.Delete(myfolder & "\Java\net_rim_cldc_io_impl.cod")
@@ -89,7 +93,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(myfolder & "\Java\RemovedFiles\net_rim_bb_apps_framework.cod")
                 End If
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                 Else
                     System.IO.File.Move(myfolder & "\Java\net_rim_bb_apps_framework.cod", myfolder & "\Java\RemovedFiles\net_rim_bb_apps_framework.cod")
                     System.IO.File.Delete(myfolder & "\Java\net_rim_bb_apps_framework.cod")
@@ -102,7 +106,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(myfolder & "\Java\RemovedFiles\net_rim_cldc.cod")
                 End If
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                 Else
                     System.IO.File.Move(myfolder & "\Java\net_rim_cldc.cod", myfolder & "\Java\RemovedFiles\net_rim_cldc.cod")
                     System.IO.File.Delete(myfolder & "\Java\net_rim_cldc.cod")
@@ -115,7 +119,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(myfolder & "\Java\RemovedFiles\net_rim_plazmic_mediaengine.cod")
                 End If
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                 Else
                     System.IO.File.Move(myfolder & "\Java\net_rim_plazmic_mediaengine.cod", myfolder & "\Java\RemovedFiles\net_rim_plazmic_mediaengine.cod")
                     System.IO.File.Delete(myfolder & "\Java\net_rim_plazmic_mediaengine.cod")
@@ -128,7 +132,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(myfolder & "\Java\RemovedFiles\net_rim_plazmic_mediaengine_smil_format.cod")
                 End If
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                 Else
                     System.IO.File.Move(myfolder & "\Java\net_rim_plazmic_mediaengine_smil_format.cod", myfolder & "\Java\RemovedFiles\net_rim_plazmic_mediaengine_smil_format.cod")
                     System.IO.File.Delete(myfolder & "\Java\net_rim_plazmic_mediaengine_smil_format.cod")
@@ -148,7 +152,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_bb_options_app.cod")
                 End If
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                 Else
                     System.IO.File.Move(myfolder + "\Java\net_rim_bb_options_app.cod", myfolder + "\Java\RemovedFiles\net_rim_bb_options_app.cod")
                     System.IO.File.Delete(myfolder + "\Java\net_rim_bb_options_app.cod")
@@ -163,7 +167,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_cldc_io_impl.cod")
                 End If
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                 Else
                     System.IO.File.Move(myfolder + "\Java\net_rim_cldc_io_impl.cod", myfolder + "\Java\RemovedFiles\net_rim_cldc_io_impl.cod")
                     System.IO.File.Delete(myfolder + "\Java\net_rim_cldc_io_impl.cod")
@@ -176,7 +180,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_bb_apps_framework.cod")
                 End If
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                 Else
 
                     System.IO.File.Move(myfolder + "\Java\net_rim_bb_apps_framework.cod", myfolder + "\Java\RemovedFiles\net_rim_bb_apps_framework.cod")
@@ -190,7 +194,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_cldc.cod")
                 End If
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                 Else
                     System.IO.File.Move(myfolder + "\Java\net_rim_cldc.cod", myfolder + "\Java\RemovedFiles\net_rim_cldc.cod")
                     System.IO.File.Delete(myfolder + "\Java\net_rim_cldc.cod")
@@ -203,7 +207,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_plazmic_mediaengine.cod")
                 End If
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                 Else
                     System.IO.File.Move(myfolder + "\Java\net_rim_plazmic_mediaengine.cod", myfolder + "\Java\RemovedFiles\net_rim_plazmic_mediaengine.cod")
                     System.IO.File.Delete(myfolder + "\Java\net_rim_plazmic_mediaengine.cod")
@@ -216,7 +220,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_plazmic_mediaengine_smil_format.cod")
                 End If
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                 Else
                     System.IO.File.Move(myfolder + "\Java\net_rim_plazmic_mediaengine_smil_format.cod", myfolder + "\Java\RemovedFiles\net_rim_plazmic_mediaengine_smil_format.cod")
                     System.IO.File.Delete(myfolder + "\Java\net_rim_plazmic_mediaengine_smil_format.cod")
@@ -229,7 +233,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_media.cod")
                 End If
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                 Else
                     System.IO.File.Move(myfolder + "\Java\net_rim_media.cod", myfolder + "\Java\RemovedFiles\net_rim_media.cod")
                     System.IO.File.Delete(myfolder + "\Java\net_rim_media.cod")
@@ -242,7 +246,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_bb_phone_resource.cod")
                 End If
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                 Else
                     System.IO.File.Move(myfolder + "\Java\net_rim_bb_phone_resource.cod", myfolder + "\Java\RemovedFiles\net_rim_bb_phone_resource.cod")
                     System.IO.File.Delete(myfolder + "\Java\net_rim_bb_phone_resource.cod")
@@ -255,7 +259,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_bb_phone_app.cod")
                 End If
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                 Else
                     System.IO.File.Move(myfolder + "\Java\net_rim_bb_phone_app.cod", myfolder + "\Java\RemovedFiles\net_rim_bb_phone_app.cod")
                     System.IO.File.Delete(myfolder + "\Java\net_rim_bb_phone_app.cod")
@@ -1020,7 +1024,7 @@ Partial Public Class Form1
                 My.Computer.FileSystem.MoveFile(foundFile, myfolder + "\Java\RemovedFiles\" + myFileInfo.Name, True)
             Next
 
-            For Each foundFile As String In My.Computer.FileSystem.GetFiles(myfolder + "\Java\", FileIO.SearchOption.SearchTopLevelOnly, "net_rim_bb_setupwizard_images_9500.cod ")
+            For Each foundFile As String In My.Computer.FileSystem.GetFiles(myfolder + "\Java\", FileIO.SearchOption.SearchTopLevelOnly, "net_rim_bb_setupwizard_images_9500.cod")
                 Dim myFileInfo As New FileInfo(foundFile)
                 My.Computer.FileSystem.MoveFile(foundFile, myfolder + "\Java\RemovedFiles\" + myFileInfo.Name, True)
             Next
@@ -1153,7 +1157,7 @@ Partial Public Class Form1
                     System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_bb_mms.cod")
                 End If
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                     MsgBox("No .cods in the Java folder of your OS install.")
                 Else
                     System.IO.File.Move(myfolder + "\Java\net_rim_bb_mms.cod", myfolder + "\Java\RemovedFiles\net_rim_bb_mms.cod")
@@ -1176,7 +1180,7 @@ Partial Public Class Form1
                 End If
 
 
-                If (FolderBrowserDialog1.SelectedPath.ToString() = "") Then
+                If (myfolder = "") Then
                 Else
                     System.IO.File.Move(myfolder + "\Java\net_rim_bb_ribbon_app.cod", myfolder + "\Java\RemovedFiles\net_rim_bb_ribbon_app.cod")
                     System.IO.File.Delete(myfolder + "\Java\net_rim_bb_ribbon_app.cod")
@@ -1220,6 +1224,10 @@ Partial Public Class Form1
         End If
 
 
+    End Sub
+
+    Private Sub BrowseDirWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BrowseDirWorker1.RunWorkerCompleted, ShrinkDirWorker1.RunWorkerCompleted
+        Me.UseWaitCursor = False
     End Sub
 #End Region
 End Class

@@ -403,52 +403,52 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
 
                 If CheckBox52.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_smime.cod")
+                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_smime.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\RemovedFiles\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox40.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_browser_plugin_docview.cod")
+                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_browser_plugin_docview.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\RemovedFiles\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_docview.cod")
+                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_docview.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\RemovedFiles\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_docviewimage.cod")
+                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_docviewimage.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\RemovedFiles\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If BBMaps.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_gas.cod")
+                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_gas.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\RemovedFiles\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs_api.cod")
+                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs_api.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\RemovedFiles\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs.cod")
+                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\RemovedFiles\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs_resource__en.cod")
+                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs_resource__en.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\RemovedFiles\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
@@ -456,23 +456,23 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
 
                 If CheckBox52.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_smime.cod")
+                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_smime.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\RemovedFiles\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If BBM.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_qm_peer.cod")
+                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_qm_peer.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\RemovedFiles\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_qm_peer_resource_en.cod")
+                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_qm_peer_resource_en.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\RemovedFiles\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
                     Next
                 End If
                 If CheckBox40.CheckState = CheckState.Checked Then
@@ -821,7 +821,7 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
                         My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_setupwizard_images_9500.cod ")
+                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_setupwizard_images_9500.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
                         My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
                     Next
@@ -1344,6 +1344,49 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
                     Next
                 End If
 
+                If CheckBox40.CheckState = CheckState.Checked Then
+                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(
+                        SourceFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_browser_plugin_docview.cod")
+                        Dim maparray As New System.IO.FileInfo(foundFile)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolder & "\Java\" & maparray.Name, True)
+                    Next
+                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(
+                        SourceFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_docview.cod")
+                        Dim maparray As New System.IO.FileInfo(foundFile)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolder & "\Java\" & maparray.Name, True)
+                    Next
+                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(
+                        SourceFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_docviewimage.cod")
+                        Dim maparray As New System.IO.FileInfo(foundFile)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolder & "\Java\" & maparray.Name, True)
+                    Next
+
+                End If
+
+                If BBMaps.CheckState = CheckState.Checked Then
+                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(
+                        SourceFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_gas.cod")
+                        Dim maparray As New System.IO.FileInfo(foundFile)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolder & "\Java\" & maparray.Name, True)
+                    Next
+                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(
+                        SourceFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs_api.cod")
+                        Dim maparray As New System.IO.FileInfo(foundFile)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolder & "\Java\" & maparray.Name, True)
+                    Next
+                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(
+                        SourceFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs.cod")
+                        Dim maparray As New System.IO.FileInfo(foundFile)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolder & "\Java\" & maparray.Name, True)
+                    Next
+                    For Each foundFile As String In My.Computer.FileSystem.GetFiles(
+                        SourceFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs_resource__en.cod")
+                        Dim maparray As New System.IO.FileInfo(foundFile)
+                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolder & "\Java\" & maparray.Name, True)
+                    Next
+
+                End If
+
                 If CheckBox8.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
                         SourceFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*aim*.cod")
@@ -1633,7 +1676,7 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
                         My.Computer.FileSystem.MoveFile(foundFile, SourceFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_setupwizard_images_9500.cod ")
+                        SourceFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_setupwizard_images_9500.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
                         My.Computer.FileSystem.MoveFile(foundFile, SourceFolder & "\Java\" & maparray.Name, True)
                     Next

@@ -37,7 +37,19 @@ Partial Public Class Form1
 
     Private Sub FAQ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FAQ.Click
         ToolStripStatusLabel1.Text = "Opening the F.A.Q./Help page..."
-        System.Diagnostics.Process.Start("www.sellevik.example/bb/shrinkfaq.html")
+        System.Diagnostics.Process.Start("http://www.sellevik.example/bb/shrinkfaq.html")
+        ToolStripStatusLabel1.Text = "Welcome to Shrink-A-OS by teltetro"
+    End Sub
+
+    Private Sub Suggestion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Suggestion.Click
+        ToolStripStatusLabel1.Text = "Opening the Suggestion page..."
+        System.Diagnostics.Process.Start("http://www.sellevik.example/bb/suggestion.html")
+        ToolStripStatusLabel1.Text = "Welcome to Shrink-A-OS by teltetro"
+    End Sub
+
+    Private Sub Donation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Donation.Click
+        ToolStripStatusLabel1.Text = "Opening the Donate page..."
+        System.Diagnostics.Process.Start("http://www.sellevik.example/bb/donate.html")
         ToolStripStatusLabel1.Text = "Welcome to Shrink-A-OS by teltetro"
     End Sub
 

@@ -57,4 +57,22 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub Browse_Click(sender As Object, e As EventArgs) Handles Browse.Click
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            TextBox1.Text = FolderBrowserDialog1.SelectedPath
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Ticks (Select All) or unticks (Select None) every box of the three removal groups. The Fixes
+    ''' group and ShrinkDir are left as they are.
+    ''' </summary>
+    Private Sub SelectAll_Click(sender As Object, e As EventArgs) Handles SelectAll.Click, SelectNone.Click
+        For Each Group As GroupBox In New GroupBox() {GroupBox1, GroupBox2, GroupBox3}
+            For Each Box As CheckBox In Group.Controls
+                Box.Checked = sender Is SelectAll
+            Next
+        Next
+    End Sub
+
 End Class
