@@ -24,18 +24,21 @@ Partial Public Class Form1
 
         'For this section I just use a progressbar just to show the user something is being done. This section handles that.
         '-------------------------------------------------------------------------------------------------------------------
-        ToolStripStatusLabel1.Text = "Shrinking..."
-        If ProgressBar1.Value >= 100 Then
-            ProgressBar1.Value = 0
-        End If
+        Me.Invoke(New MethodInvoker(
+            Sub()
+                ToolStripStatusLabel1.Text = "Shrinking..."
+                If ProgressBar1.Value >= 100 Then
+                    ProgressBar1.Value = 0
+                End If
 
-        ProgressBar1.Minimum = 0
-        ProgressBar1.Maximum = 100
-        For i = 0 To 99
-            ProgressBar1.Value += 1
-        Next
+                ProgressBar1.Minimum = 0
+                ProgressBar1.Maximum = 100
+                For i = 0 To 99
+                    ProgressBar1.Value += 1
+                Next
 
-        Me.UseWaitCursor = True
+                Me.UseWaitCursor = True
+            End Sub))
 
         '-------------------------------------------------------------------------------------------------------------------
 
@@ -59,10 +62,10 @@ Partial Public Class Form1
         'Here I Implemented Quick Launch for App Loaders.
 
         If QuickLaunch.Checked = True Then
-            ToolStripStatusLabel1.Text = "Fixing .141 Quick Launch support..."
+            Me.Invoke(New MethodInvoker(Sub() ToolStripStatusLabel1.Text = "Fixing .141 Quick Launch support..."))
             If System.IO.File.Exists(myfolder & "\Java\" & "net_rim_bb_options_app.cod") Then
                 If System.IO.File.Exists(myfolder & "\Java\RemovedFiles\net_rim_bb_options_app.cod") Then
-                    System.IO.File.Delete(myfolder & "\Java\RemovedFiles\net_rim_bb_options_app.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder & "\Java\RemovedFiles\net_rim_bb_options_app.cod", myfolder & "\Java\net_rim_bb_options_app.cod", True)
                 End If
 
                 If (myfolder = "") Then
@@ -77,7 +80,7 @@ Partial Public Class Form1
 
             If System.IO.File.Exists(myfolder & "\Java\" & "net_rim_cldc_io_impl.cod") Then
                 If System.IO.File.Exists(myfolder & "\Java\RemovedFiles\net_rim_cldc_io_impl.cod") Then
-                    System.IO.File.Delete(myfolder & "\Java\RemovedFiles\net_rim_cldc_io_impl.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder & "\Java\RemovedFiles\net_rim_cldc_io_impl.cod", myfolder & "\Java\net_rim_cldc_io_impl.cod", True)
                 End If
 
                 If (myfolder = "") Then
@@ -90,7 +93,7 @@ Partial Public Class Form1
 
             If System.IO.File.Exists(myfolder & "\Java\" & "net_rim_bb_apps_framework.cod") Then
                 If System.IO.File.Exists(myfolder & "\Java\RemovedFiles\net_rim_bb_apps_framework.cod") Then
-                    System.IO.File.Delete(myfolder & "\Java\RemovedFiles\net_rim_bb_apps_framework.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder & "\Java\RemovedFiles\net_rim_bb_apps_framework.cod", myfolder & "\Java\net_rim_bb_apps_framework.cod", True)
                 End If
 
                 If (myfolder = "") Then
@@ -103,7 +106,7 @@ Partial Public Class Form1
 
             If System.IO.File.Exists(myfolder & "\Java\" & "net_rim_cldc.cod") Then
                 If System.IO.File.Exists(myfolder & "\Java\RemovedFiles\net_rim_cldc.cod") Then
-                    System.IO.File.Delete(myfolder & "\Java\RemovedFiles\net_rim_cldc.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder & "\Java\RemovedFiles\net_rim_cldc.cod", myfolder & "\Java\net_rim_cldc.cod", True)
                 End If
 
                 If (myfolder = "") Then
@@ -116,7 +119,7 @@ Partial Public Class Form1
 
             If System.IO.File.Exists(myfolder & "\Java\" & "net_rim_plazmic_mediaengine.cod") Then
                 If System.IO.File.Exists(myfolder & "\Java\RemovedFiles\net_rim_plazmic_mediaengine.cod") Then
-                    System.IO.File.Delete(myfolder & "\Java\RemovedFiles\net_rim_plazmic_mediaengine.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder & "\Java\RemovedFiles\net_rim_plazmic_mediaengine.cod", myfolder & "\Java\net_rim_plazmic_mediaengine.cod", True)
                 End If
 
                 If (myfolder = "") Then
@@ -129,7 +132,7 @@ Partial Public Class Form1
 
             If System.IO.File.Exists(myfolder & "\Java\" & "net_rim_plazmic_mediaengine_smil_format.cod") Then
                 If System.IO.File.Exists(myfolder & "\Java\RemovedFiles\net_rim_plazmic_mediaengine_smil_format.cod") Then
-                    System.IO.File.Delete(myfolder & "\Java\RemovedFiles\net_rim_plazmic_mediaengine_smil_format.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder & "\Java\RemovedFiles\net_rim_plazmic_mediaengine_smil_format.cod", myfolder & "\Java\net_rim_plazmic_mediaengine_smil_format.cod", True)
                 End If
 
                 If (myfolder = "") Then
@@ -140,16 +143,16 @@ Partial Public Class Form1
                 End If
             End If
 
-            ToolStripStatusLabel1.Text = ".141 Quick Launch has been fixed."
+            Me.Invoke(New MethodInvoker(Sub() ToolStripStatusLabel1.Text = ".141 Quick Launch has been fixed."))
         End If
 
         'Here I implement the Quick Launch 4.1 code for 4.2-4.3.
 
         If QLaunch148.Checked = True Then
-            ToolStripStatusLabel1.Text = "Fixing .148 Quick Launch support..."
+            Me.Invoke(New MethodInvoker(Sub() ToolStripStatusLabel1.Text = "Fixing .148 Quick Launch support..."))
             If System.IO.File.Exists(myfolder + "\Java\" + "net_rim_bb_options_app.cod") Then
                 If System.IO.File.Exists(myfolder + "\Java\RemovedFiles\net_rim_bb_options_app.cod") Then
-                    System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_bb_options_app.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder + "\Java\RemovedFiles\net_rim_bb_options_app.cod", myfolder + "\Java\net_rim_bb_options_app.cod", True)
                 End If
 
                 If (myfolder = "") Then
@@ -164,7 +167,7 @@ Partial Public Class Form1
 
             If System.IO.File.Exists(myfolder + "\Java\" + "net_rim_cldc_io_impl.cod") Then
                 If System.IO.File.Exists(myfolder + "\Java\RemovedFiles\net_rim_cldc_io_impl.cod") Then
-                    System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_cldc_io_impl.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder + "\Java\RemovedFiles\net_rim_cldc_io_impl.cod", myfolder + "\Java\net_rim_cldc_io_impl.cod", True)
                 End If
 
                 If (myfolder = "") Then
@@ -177,7 +180,7 @@ Partial Public Class Form1
 
             If System.IO.File.Exists(myfolder + "\Java\" + "net_rim_bb_apps_framework.cod") Then
                 If System.IO.File.Exists(myfolder + "\Java\RemovedFiles\net_rim_bb_apps_framework.cod") Then
-                    System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_bb_apps_framework.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder + "\Java\RemovedFiles\net_rim_bb_apps_framework.cod", myfolder + "\Java\net_rim_bb_apps_framework.cod", True)
                 End If
 
                 If (myfolder = "") Then
@@ -191,7 +194,7 @@ Partial Public Class Form1
 
             If System.IO.File.Exists(myfolder + "\Java\" + "net_rim_cldc.cod") Then
                 If System.IO.File.Exists(myfolder + "\Java\RemovedFiles\net_rim_cldc.cod") Then
-                    System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_cldc.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder + "\Java\RemovedFiles\net_rim_cldc.cod", myfolder + "\Java\net_rim_cldc.cod", True)
                 End If
 
                 If (myfolder = "") Then
@@ -204,7 +207,7 @@ Partial Public Class Form1
 
             If System.IO.File.Exists(myfolder + "\Java\" + "net_rim_plazmic_mediaengine.cod") Then
                 If System.IO.File.Exists(myfolder + "\Java\RemovedFiles\net_rim_plazmic_mediaengine.cod") Then
-                    System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_plazmic_mediaengine.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder + "\Java\RemovedFiles\net_rim_plazmic_mediaengine.cod", myfolder + "\Java\net_rim_plazmic_mediaengine.cod", True)
                 End If
 
                 If (myfolder = "") Then
@@ -217,7 +220,7 @@ Partial Public Class Form1
 
             If System.IO.File.Exists(myfolder + "\Java\" + "net_rim_plazmic_mediaengine_smil_format.cod") Then
                 If System.IO.File.Exists(myfolder + "\Java\RemovedFiles\net_rim_plazmic_mediaengine_smil_format.cod") Then
-                    System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_plazmic_mediaengine_smil_format.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder + "\Java\RemovedFiles\net_rim_plazmic_mediaengine_smil_format.cod", myfolder + "\Java\net_rim_plazmic_mediaengine_smil_format.cod", True)
                 End If
 
                 If (myfolder = "") Then
@@ -230,7 +233,7 @@ Partial Public Class Form1
 
             If System.IO.File.Exists(myfolder + "\Java\" + "net_rim_media.cod") Then
                 If System.IO.File.Exists(myfolder + "\Java\RemovedFiles\net_rim_media.cod") Then
-                    System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_media.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder + "\Java\RemovedFiles\net_rim_media.cod", myfolder + "\Java\net_rim_media.cod", True)
                 End If
 
                 If (myfolder = "") Then
@@ -243,7 +246,7 @@ Partial Public Class Form1
 
             If System.IO.File.Exists(myfolder + "\Java\" + "net_rim_bb_phone_resource.cod") Then
                 If System.IO.File.Exists(myfolder + "\Java\RemovedFiles\net_rim_bb_phone_resource.cod") Then
-                    System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_bb_phone_resource.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder + "\Java\RemovedFiles\net_rim_bb_phone_resource.cod", myfolder + "\Java\net_rim_bb_phone_resource.cod", True)
                 End If
 
                 If (myfolder = "") Then
@@ -256,7 +259,7 @@ Partial Public Class Form1
 
             If System.IO.File.Exists(myfolder + "\Java\" + "net_rim_bb_phone_app.cod") Then
                 If System.IO.File.Exists(myfolder + "\Java\RemovedFiles\net_rim_bb_phone_app.cod") Then
-                    System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_bb_phone_app.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder + "\Java\RemovedFiles\net_rim_bb_phone_app.cod", myfolder + "\Java\net_rim_bb_phone_app.cod", True)
                 End If
 
                 If (myfolder = "") Then
@@ -266,7 +269,7 @@ Partial Public Class Form1
                     My.Computer.Network.DownloadFile("http://www.downloads.example/bb/hybrid/qlfix/net_rim_bb_phone_app.cod", myfolder + "\Java\net_rim_bb_phone_app.cod")
                 End If
             End If
-            ToolStripStatusLabel1.Text = ".148 Quick Launch has been fixed."
+            Me.Invoke(New MethodInvoker(Sub() ToolStripStatusLabel1.Text = ".148 Quick Launch has been fixed."))
 
         End If
 
@@ -1151,10 +1154,10 @@ Partial Public Class Form1
         '--------------------------------------------------------------------------------------------------
 
         If (MMS.CheckState = CheckState.Checked) Then
-            ToolStripStatusLabel1.Text = "Fixing MMS..."
+            Me.Invoke(New MethodInvoker(Sub() ToolStripStatusLabel1.Text = "Fixing MMS..."))
             If System.IO.File.Exists(myfolder + "\Java\" + "net_rim_bb_mms.cod") Then
                 If System.IO.File.Exists(myfolder + "\Java\RemovedFiles\net_rim_bb_mms.cod") Then
-                    System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_bb_mms.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder + "\Java\RemovedFiles\net_rim_bb_mms.cod", myfolder + "\Java\net_rim_bb_mms.cod", True)
                 End If
 
                 If (myfolder = "") Then
@@ -1163,7 +1166,7 @@ Partial Public Class Form1
                     System.IO.File.Move(myfolder + "\Java\net_rim_bb_mms.cod", myfolder + "\Java\RemovedFiles\net_rim_bb_mms.cod")
                     System.IO.File.Delete(myfolder + "\Java\net_rim_bb_mms.cod")
                     My.Computer.Network.DownloadFile("http://www.downloads.example/bb/hybrid/net_rim_bb_mms.cod", myfolder + "\Java\net_rim_bb_mms.cod")
-                    ToolStripStatusLabel1.Text = "MMS has been fixed. "
+                    Me.Invoke(New MethodInvoker(Sub() ToolStripStatusLabel1.Text = "MMS has been fixed. "))
                 End If
             End If
         End If
@@ -1173,10 +1176,10 @@ Partial Public Class Form1
         '--------------------------------------------------------------------------------------------------
 
         If (Lock.CheckState = CheckState.Checked) Then
-            ToolStripStatusLabel1.Text = "Fixing .141 Lock Button..."
+            Me.Invoke(New MethodInvoker(Sub() ToolStripStatusLabel1.Text = "Fixing .141 Lock Button..."))
             If System.IO.File.Exists(myfolder + "\Java\" + "net_rim_bb_ribbon_app.cod") Then
                 If System.IO.File.Exists(myfolder + "\Java\RemovedFiles\net_rim_bb_ribbon_app.cod") Then
-                    System.IO.File.Delete(myfolder + "\Java\RemovedFiles\net_rim_bb_ribbon_app.cod")
+                    My.Computer.FileSystem.MoveFile(myfolder + "\Java\RemovedFiles\net_rim_bb_ribbon_app.cod", myfolder + "\Java\net_rim_bb_ribbon_app.cod", True)
                 End If
 
 
@@ -1190,13 +1193,13 @@ Partial Public Class Form1
 
             End If
 
-            ToolStripStatusLabel1.Text = "Lock Button has been fixed."
+            Me.Invoke(New MethodInvoker(Sub() ToolStripStatusLabel1.Text = "Lock Button has been fixed."))
         End If
         '--------------------------------------------------------------------------------------------------
         'Disable App Loader Updater by Deleting Vendor.xml if it exists.
         '--------------------------------------------------------------------------------------------------
 
-        ToolStripStatusLabel1.Text = "Deleting Vendor.xml if it exists..."
+        Me.Invoke(New MethodInvoker(Sub() ToolStripStatusLabel1.Text = "Deleting Vendor.xml if it exists..."))
         If My.Computer.FileSystem.FileExists("C:\Program Files (x86)\Common Files\Research In Motion\AppLoader\Vendor.xml") = True Then
 
             Kill("C:\Program Files (x86)\Common Files\Research In Motion\AppLoader\Vendor.xml")

@@ -20,10 +20,12 @@ Module Helpers
 
     ''' <summary>
     ''' Shows a new main window with no box ticked. The boxes are bound to My.Settings, which one
-    ''' process shares, so the settings go back to their defaults first.
+    ''' process shares, so the settings go back to their defaults first. A control touched from
+    ''' another thread than the window's throws, as it does on Windows under a debugger.
     ''' </summary>
     Function OpenMainWindow() As ShrinkAOS.Form1
         ShrinkAOS.My.MySettings.Default.Reset()
+        Control.CheckForIllegalCrossThreadCalls = True
         Dim Main As New ShrinkAOS.Form1
         Main.Show()
         Return Main

@@ -28,6 +28,9 @@ Public Class OutsideTests
         Assert.Equal("Java/net_rim_bb_mms.cod", File.ReadAllText(Path.Combine(Folder, "Java", "RemovedFiles", "net_rim_bb_mms.cod")))
         Assert.Equal("bb/hybrid/net_rim_bb_mms.cod", File.ReadAllText(Path.Combine(Folder, "Java", "net_rim_bb_mms.cod")))
         Assert.False(File.Exists(Path.Combine(Folder, "C:/Program Files (x86)/Common Files/Research In Motion/AppLoader/Vendor.xml")))
+
+        ShrinkAndWait(Main)
+        Assert.Equal("Java/net_rim_bb_mms.cod", File.ReadAllText(Path.Combine(Folder, "Java", "RemovedFiles", "net_rim_bb_mms.cod")))
         Main.Close()
     End Sub
 
