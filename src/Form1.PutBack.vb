@@ -13,17 +13,17 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
         ' This runs before any file work. A final status is written only on the completed path and
         ' on the no-folder path of each branch.
         ToolStripStatusLabel1.Text = "Your OS is being put back..."
-        Dim SourceFolderboot0 As String
+        Dim CurrentFolder As String
 
 
         ' The root comes from the process working directory, so it follows where the tool was
         ' started from, which need not be the folder of the executable.
         If ShrinkDir.CheckState = CheckState.Checked Then
-            SourceFolderboot0 = My.Computer.FileSystem.CurrentDirectory
+            CurrentFolder = My.Computer.FileSystem.CurrentDirectory
 
             ' Only RemovedFiles is tested. Java\ is its parent, so whenever this passes, the
             ' destination folder of every restoring move below exists.
-            If My.Computer.FileSystem.DirectoryExists(SourceFolderboot0 & "\Java\RemovedFiles\") Then
+            If My.Computer.FileSystem.DirectoryExists(CurrentFolder & "\Java\RemovedFiles\") Then
 
                 ' ProgressBar.Value must stay between Minimum and Maximum. A bar left at 100 by an
                 ' earlier click is set back to 0 so the 100 single steps below can run again.
@@ -54,51 +54,51 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
                     ' throws, the moves already made stay done and the remaining boxes are not
                     ' processed.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "CJK.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "CJK.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_tid_dynamic_transcoding_data_x_Johab.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_tid_dynamic_transcoding_data_x_Johab.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_tid_dynamic_transcoding_data_KSC5601.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_tid_dynamic_transcoding_data_KSC5601.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     ' Suffix patterns like this one match only names that end in the code right
                     ' before .cod, for example x_eu.cod, but not x_eu_y.cod.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_eu.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_eu.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_no.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_no.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_sv.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_sv.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_id.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_id.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_nl.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_nl.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_pl.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_pl.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
@@ -107,112 +107,112 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
                     ' Wildcard matching on Windows ignores case, so this also takes names with
                     ' Korean or KOREAN in them.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*korean*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*korean*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     ' This is an exact name, so only a file with precisely this name in some
                     ' subfolder of RemovedFiles is moved.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_tid_dynamic_transcoding_data_EUC_KR.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_tid_dynamic_transcoding_data_EUC_KR.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox50.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*german*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*german*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_de.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_de.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox49.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*greek*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*greek*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_el.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_el.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox41.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*hebrew*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*hebrew*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_he.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_he.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox51.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*chinese*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*chinese*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     ' This is a substring pattern, so any .cod whose name contains pinyin is
                     ' moved, whatever else the name says.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*pinyin*.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*pinyin*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     ' This matches x_zh.cod but not x_zh_CN.cod, which is why each region form
                     ' below has its own loop.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_zh.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_zh.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     ' The trailing * also takes longer names such as x_zh_CN_extra.cod, unlike the
                     ' plain *_zh.cod above.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_zh_CN*.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_zh_CN*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_zh_TW*.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_zh_TW*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_zh_HK*.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_zh_HK*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox45.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*czech*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*czech*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_cs.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_cs.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
@@ -220,65 +220,65 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
 
                 If CheckBox48.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*hungarian*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*hungarian*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_hu.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_hu.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox44.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                    SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*turkish*.cod")
+                    CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*turkish*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_tr.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_tr.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox2.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*gb*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*gb*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox43.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_af.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_af.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*afrikaans*.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*afrikaans*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox42.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_ar.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_ar.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*arabic*.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*arabic*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
@@ -286,88 +286,88 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
 
                 If CheckBox46.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*catalan*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*catalan*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox3.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*french*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*french*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_fr.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_fr.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox10.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*spanish*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*spanish*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_es.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_es.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox4.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*portuguese*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*portuguese*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     ' This does not match x_pt_br.cod, because the name must end in _pt right
                     ' before .cod. That form is taken by the next loop.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_pt.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_pt.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     ' This exact suffix is needed because the *_pt.cod pattern above does not
                     ' cover _pt_br names.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_pt_br.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_pt_br.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox9.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*dutch*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*dutch*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_du.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_du.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox11.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*italian*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*italian*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_it.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_it.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
@@ -375,80 +375,80 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
 
                 If CheckBox37.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_ja.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_ja.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*japanese*.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*japanese*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox39.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*russian*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*russian*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_ru.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*_ru.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox52.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_smime.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_smime.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox40.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_browser_plugin_docview.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_browser_plugin_docview.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_docview.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_docview.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_docviewimage.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_docviewimage.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If BBMaps.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_gas.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_gas.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs_api.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs_api.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs_resource__en.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs_resource__en.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
@@ -456,64 +456,64 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
 
                 If CheckBox52.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_smime.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_smime.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If BBM.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_qm_peer.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_qm_peer.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_qm_peer_resource_en.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_qm_peer_resource_en.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                 End If
                 If CheckBox40.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_browser_plugin_docview.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_browser_plugin_docview.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_docview.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_docview.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_docviewimage.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_docviewimage.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If BBMaps.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_gas.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_gas.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs_api.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs_api.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs_resource__en.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_lbs_resource__en.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
@@ -522,98 +522,98 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
                     ' aim is matched anywhere in the name, so any .cod containing those letters is
                     ' moved with this box.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*aim*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*aim*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "aim.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "aim.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox5.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*google*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*google*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "GoogleTalk.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "GoogleTalk.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox7.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*icq*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*icq*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "icq.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "icq.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox6.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*msn*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*msn*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "WindowsLiveMessenger.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "WindowsLiveMessenger.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox12.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*yahoo*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*yahoo*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "YahooMessenger.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "YahooMessenger.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox13.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*facebook*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*facebook*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "Facebook.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "Facebook.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox14.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*flickr*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*flickr*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "Flickr.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "Flickr.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
@@ -623,31 +623,31 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
                     ' ticked, the CheckBox18, CheckBox17 and CheckBox15 loops further down find
                     ' nothing left to move.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "DocsToGo*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "DocsToGo*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "SheetToGo*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "SheetToGo*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "SlideshowToGo*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "SlideshowToGo*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "WordToGo*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "WordToGo*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     ' The .alx file is matched by exact name, unlike the wildcard .cod patterns
                     ' above it.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "DocumentsToGo47.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "DocumentsToGo47.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
@@ -656,27 +656,27 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
                     ' This repeats a pattern from the CheckBox16 block. It moves files only when
                     ' CheckBox16 is unticked or when new matches appeared since that loop ran.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "SheetToGo*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "SheetToGo*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox17.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "SlideshowToGo*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "SlideshowToGo*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox15.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "WordToGo*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "WordToGo*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
@@ -685,24 +685,24 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
                     ' This box restores both the wordmole and the brickbreaker files. With it
                     ' ticked, the CheckBox20 and CheckBox19 loops find nothing left to move.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*wordmole*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*wordmole*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "WordMole.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "WordMole.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*brickbreaker*.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*brickbreaker*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "BrickBreaker.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "BrickBreaker.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
 
@@ -712,14 +712,14 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
                     ' This is the same pattern pair as in the CheckBox21 block, so it covers
                     ' brickbreaker on its own when CheckBox21 is unticked.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                       SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*brickbreaker*.cod")
+                       CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*brickbreaker*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "BrickBreaker.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "BrickBreaker.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
 
@@ -729,72 +729,72 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
                     ' This is the same pattern pair as in the CheckBox21 block, so it covers
                     ' wordmole on its own when CheckBox21 is unticked.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*wordmole*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*wordmole*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "WordMole.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "WordMole.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                 End If
 
                 If CheckBox29.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_app_center.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_app_center.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox25.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_medialoader_backgrounds_360x480_t.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_medialoader_backgrounds_360x480_t.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_medialoader_360x480_t.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_medialoader_360x480_t.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox28.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_font_latin_truetype.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_font_latin_truetype.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                 End If
                 If CheckBox26.CheckState = CheckState.Checked Then
                     ' help is matched anywhere in the name, so every .cod containing it is
                     ' restored, not only one specific file.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*help*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*help*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
 
                     Next
 
                 End If
                 If CheckBox34.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_event_log_viewer_app.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_event_log_viewer_app.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox27.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_otaupgrade.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_otaupgrade.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                 End If
 
@@ -802,65 +802,65 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
                     ' password is matched anywhere in the name, so any .cod containing it comes
                     ' back with this box.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*password*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "*password*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "PasswordKeeper.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "PasswordKeeper.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox23.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_setupwizard_app.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_setupwizard_app.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_setupwizard_images_9500.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_setupwizard_images_9500.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox30.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_addressbook_simapp.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_addressbook_simapp.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_simphonebook.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_simphonebook.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox22.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_phone_tty_enabler.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_phone_tty_enabler.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox32.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "VodafoneMusic.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "VodafoneMusic.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "VodafoneMusic.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "VodafoneMusic.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
@@ -868,51 +868,51 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
                 If CheckBox35.CheckState = CheckState.Checked Then
                     ' The trailing * takes every .cod whose name starts with net_rim_vad.
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_vad*.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_vad*.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox33.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_voicenotesrecorder.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_voicenotesrecorder.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox31.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "VZNavigator.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "VZNavigator.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "VZNavigator.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "VZNavigator.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "SMSWakeup.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "SMSWakeup.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
 
                 If CheckBox38.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "MOD.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "MOD.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "MOD.alx")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "MOD.alx")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
@@ -920,9 +920,9 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
 
                 If CheckBox36.CheckState = CheckState.Checked Then
                     For Each foundFile As String In My.Computer.FileSystem.GetFiles(
-                        SourceFolderboot0 & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_medialoader_ringtones_9500.cod")
+                        CurrentFolder & "\Java\RemovedFiles\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, "net_rim_bb_medialoader_ringtones_9500.cod")
                         Dim maparray As New System.IO.FileInfo(foundFile)
-                        My.Computer.FileSystem.MoveFile(foundFile, SourceFolderboot0 & "\Java\" & maparray.Name, True)
+                        My.Computer.FileSystem.MoveFile(foundFile, CurrentFolder & "\Java\" & maparray.Name, True)
                     Next
 
                 End If
