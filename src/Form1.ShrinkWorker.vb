@@ -5,7 +5,7 @@ Partial Public Class Form1
 #Region "Reduce App Loader Size"
 
 
-    Private Sub BrowseDirWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BrowseDirWorker1.DoWork, ShrinkDirWorker1.DoWork
+    Private Sub ShrinkWorkers_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BrowseDirWorker1.DoWork, ShrinkDirWorker1.DoWork
         'Here we'll make the folder, if it doesn't exist, that the removed files will be moved to.
         Dim myfolder As String
         If sender Is ShrinkDirWorker1 Then
@@ -1229,7 +1229,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub BrowseDirWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BrowseDirWorker1.RunWorkerCompleted, ShrinkDirWorker1.RunWorkerCompleted
+    Private Sub ShrinkWorkers_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BrowseDirWorker1.RunWorkerCompleted, ShrinkDirWorker1.RunWorkerCompleted
         Me.UseWaitCursor = False
     End Sub
 #End Region
