@@ -950,7 +950,7 @@ Private Sub Putitback_Click(ByVal sender As System.Object, ByVal e As System.Eve
         ' branch. The dialog is not shown here; the root is whatever path FolderBrowserDialog1
         ' holds at this moment.
         If ShrinkDir.CheckState = CheckState.Unchecked Then
-            Dim SourceFolder As String = FolderBrowserDialog1.SelectedPath.ToString()
+            Dim SourceFolder As String = FolderBrowserDialog1.SelectedPath
 
             ' This uses the same gate as the current-folder branch. Java\ under the chosen folder
             ' is the destination and is the parent of what is tested.

@@ -11,7 +11,7 @@ Partial Public Class Form1
         If sender Is ShrinkDirWorker1 Then
             myfolder = My.Computer.FileSystem.CurrentDirectory
         Else
-            myfolder = FolderBrowserDialog1.SelectedPath.ToString
+            myfolder = FolderBrowserDialog1.SelectedPath
         End If
 
         If My.Computer.FileSystem.DirectoryExists(myfolder & "\Java\RemovedFiles\") Then
